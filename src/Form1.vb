@@ -20,10 +20,21 @@ Partial Public Class Form1
         'clear the output on every run
         txtOut.Clear()
 
-        ' Blank or non-numeric text throws when implicitly converted to Integer.
-        initial = txtInitial.Text()
-        increment = txtIncrement.Text()
-        limit = txtLimit.Text()
+        ' Blank, non-numeric or too large text can't be converted to Integer.
+        Try
+            initial = txtInitial.Text()
+            increment = txtIncrement.Text()
+            limit = txtLimit.Text()
+        Catch
+            txtOut.AppendText("enter a number in each field")
+            Exit Sub
+        End Try
+
+        ' A step of zero would never reach the limit.
+        If increment = 0 Then
+            txtOut.AppendText("the increment can't be zero")
+            Exit Sub
+        End If
 
         ' A negative step counts down; a start already past the limit skips the loop.
         For index = initial To limit Step increment

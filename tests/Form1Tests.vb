@@ -24,9 +24,10 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact()> Public Sub BlankFieldThrows()
+    <Fact()> Public Sub BlankFieldOrZeroIncrementIsRefused()
         Using form As New Form1
-            Assert.Throws(Of InvalidCastException)(Function() PressOK(form, "", "1", "1"))
+            Assert.Equal("enter a number in each field", PressOK(form, "", "1", "1"))
+            Assert.Equal("the increment can't be zero", PressOK(form, "1", "0", "1"))
         End Using
     End Sub
 End Class
